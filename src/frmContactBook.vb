@@ -23,6 +23,8 @@ Public Class frmContactBook
     Public Sub New()
         ' call to build the form
         Me.InitializeComponent()
+        ' Mono lays a toolbar text box out at the width of its text; keep the search box its designed 100 wide
+        tspSearchTerm.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
 
         ' load data for our contact members with data from disk
         contacts = New List(Of Contact)()
