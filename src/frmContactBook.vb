@@ -133,6 +133,7 @@ Public Class frmContactBook
         Else
             ' clears the current list for a new contacts
             contacts = New List(Of Contact)()
+            currentPosition = 0
             ClearScreen()
         End If
 
@@ -246,22 +247,21 @@ Public Class frmContactBook
         dirtyForm = True
     End Sub
 
-    ' menu command to remove the first contact from the body
+    ' menu command to remove the contact on screen from the book
     Private Sub removeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeToolStripMenuItem.Click
-        'test i f the contact list is zeror
+        contacts.Remove(currentContact)
+        dirtyForm = True
+        'test if the contact list is now empty
         If contacts.Count = 0 Then
-            contacts.Remove(currentContact)
-            ' but if currentPosition is zero
-            If currentPosition = 0 Then
-                ' increment the current position
-                currentPosition += 1
-            End If
+            ' nothing left to show, clear the fields as New does
+            ClearScreen()
         Else
-            ' if greater than zero move back to the current Contact 
-            currentPosition -= 1
+            ' move back to the contact before the removed one; the first stays at index zero
+            If currentPosition > 0 Then
+                currentPosition -= 1
+            End If
             currentContact = contacts(currentPosition)
             LoadCurrentContact()
-            dirtyForm = True
         End If
     End Sub
 
@@ -382,6 +382,7 @@ Public Class frmContactBook
             ' Loaded contacts are sorted the same way as in SaveCurrentContact so navigation order
             ' matches.
             contacts = c.ToList()
+            currentPosition = 0
 
             ' An empty file leaves the screen and currentContact unchanged.
             If contacts.Count > 0 Then
