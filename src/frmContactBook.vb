@@ -242,6 +242,7 @@ Public Class frmContactBook
         ' saved with both names filled in.
         currentContact = New Contact()
         contacts.Add(currentContact)
+        currentPosition = contacts.Count - 1
         ClearScreen()
         ' Only add and remove set dirtyForm; typing into the fields does not.
         dirtyForm = True

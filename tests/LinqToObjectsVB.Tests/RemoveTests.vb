@@ -2,7 +2,6 @@
 ''' Remove takes the contact on screen out of the book, and New and Open leave a position that
 ''' Back, Forward and Remove can start from.
 ''' </summary>
-<Collection("Windows Forms")>
 Public Class RemoveTests
 
     <Fact>

@@ -1,7 +1,6 @@
 ''' <summary>
 ''' Job 1: the start makes the contact book the main window, on one blank contact.
 ''' </summary>
-<Collection("Windows Forms")>
 Public Class StartTests
 
     <Fact>
