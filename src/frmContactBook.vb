@@ -134,6 +134,8 @@ Public Class frmContactBook
             ' clears the current list for a new contacts
             contacts = New List(Of Contact)()
             currentPosition = 0
+            ' a new book has no file yet, so its first save asks for one
+            currentFilePath = String.Empty
             ClearScreen()
         End If
 
@@ -333,6 +335,10 @@ Public Class frmContactBook
                 currentContact.CellPhone = txtCellPhone.Text
                 currentContact.Fax = txtFax.Text
                 currentContact.Email = txtEmailAddress.Text
+                ' a contact typed after New or after removing the last one is not in the list yet
+                If Not contacts.Contains(currentContact) Then
+                    contacts.Add(currentContact)
+                End If
                 ' Every accepted save re-sorts by last, first and middle name into a new list.
                 ' This keeps back and forward walking in name order.
                 contacts = (From contact In contacts _
@@ -480,8 +486,8 @@ Public Class frmContactBook
             ' nothing
         End Try
 
-        ' When nothing matches, c is Nothing and LoadCurrentContact throws; the message box below
-        ' reports it.
+        ' A name left in the list from an earlier book or spelling may match nothing; the contact
+        ' on screen then stays.
         Try
             ' this is a lambda expression to find the last name in the data base
             Dim c As Contact = (From contact In contacts _
@@ -489,6 +495,10 @@ Public Class frmContactBook
                                 And contact.LastName.Equals(lastNameMatch) _
                                 And contact.MiddleName.Equals(middleNameMatch) _
                                 Select contact).FirstOrDefault()
+            If c Is Nothing Then
+                MessageBox.Show("No matches were found", "Search Complete")
+                Return
+            End If
 
             ' save current contact
             currentContact = c

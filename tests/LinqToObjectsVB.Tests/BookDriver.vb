@@ -83,12 +83,22 @@ Public Class BookDriver
         Click(CType(Find("toolStrip1"), ToolStrip).Items(item), answers)
     End Sub
 
+    ' picks the name at that index in the lower list
+    Public Sub Pick(ByVal index As Integer, ByVal ParamArray answers As String())
+        Dim names = CType(Find("lstNames"), ListBox)
+        Answering(Sub() names.SelectedIndex = index, answers)
+    End Sub
+
     Private Sub Click(ByVal item As ToolStripItem, ByVal answers As String())
+        Answering(AddressOf item.PerformClick, answers)
+    End Sub
+
+    Private Sub Answering(ByVal action As Action, ByVal answers As String())
         For Each answer In answers
             Me.answers.Enqueue(answer)
         Next
         timer.Start()
-        item.PerformClick()
+        action()
         timer.Stop()
     End Sub
 
@@ -108,7 +118,13 @@ Public Class BookDriver
                 fileName.Text = answer
                 answer = If(dialog.Text.StartsWith("Open"), "Open", "Save")
             End If
-            controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
+            ' an answer the dialog has no button for closes it too, and the test fails on Dialogs
+            Dim button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+            If button Is Nothing Then
+                dialog.Close()
+            Else
+                button.PerformClick()
+            End If
         Next
     End Sub
 

@@ -76,15 +76,20 @@ Public Class JobTests
             d.Enter("Amy Lee Adams", "Al Avery", "Bob Brown")
             d.Tool("tsbNavBack")
             CType(d.Find("lstAlphas"), ListBox).SelectedItem = "A"
-            Dim names = CType(d.Find("lstNames"), ListBox)
-            names.SelectedIndex = 0
-            Assert.Equal("Lee", d.Text("txtMiddleName"))
-            ' a contact without a middle name is found too
-            names.SelectedIndex = 1
+            ' a contact without a middle name is found
+            d.Pick(1)
             Assert.Equal("Now Viewing Al Avery", d.Status)
-            ' and back and forward go on from it
+            ' and back and forward go on from it, here after a rename that leaves the old name listed
+            d.Find("txtFirstName").Text = "Alan"
             d.Tool("tsbNavForward")
             Assert.Equal("Brown", d.Text("txtLastName"))
+            d.Pick(0)
+            Assert.Equal("Lee", d.Text("txtMiddleName"))
+            ' the old name matches nothing, and the contact on screen stays where it is
+            d.Pick(1, "OK")
+            Assert.Equal({"Search Complete"}, d.Dialogs)
+            d.Tool("tsbNavForward")
+            Assert.Equal("Now Viewing Alan Avery", d.Status)
         End Using
     End Sub
 
@@ -145,17 +150,22 @@ Public Class JobTests
     <Fact>
     Public Sub NewEmptiesTheBookOnceItIsSaved()
         Dim path = BookDriver.NewFilePath()
+        Dim other = BookDriver.NewFilePath()
         Using d As New BookDriver()
             d.Enter("Amy Adams", "Bob Brown")
             ' unsaved: New only offers to save
             d.Menu("fileToolStripMenuItem", "newToolStripMenuItem", "Yes", path, "OK")
             Assert.Equal("Brown", d.Text("txtLastName"))
             d.Menu("fileToolStripMenuItem", "newToolStripMenuItem")
-            Assert.Equal({"Save Current Data", "Save CON Document As", "File Saved."}, d.Dialogs)
             Assert.Equal(String.Empty, d.Text("txtLastName"))
             Assert.Empty(d.ListAll())
+            ' the new book has no file yet: its first save asks for one and keeps what was typed
+            d.Type("Cal Clark")
+            d.Tool("tsbSave", other, "OK")
+            Assert.Equal({"Save Current Data", "Save CON Document As", "File Saved.", "Save CON Document", "File Saved."}, d.Dialogs)
         End Using
         Assert.Equal(2, Serializer.Deserialize(path).Count)
+        Assert.Equal("Clark", Serializer.Deserialize(other).Single().LastName)
     End Sub
 
     <Fact>
