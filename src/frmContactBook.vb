@@ -473,7 +473,7 @@ Public Class frmContactBook
         names = fullName.Split(",")
 
         lastNameMatch = names(0).Trim()
-        firstLastName = names(1).ToString().Trim()
+        firstLastName = names(1).Trim()
         firstLastNames = firstLastName.Split(" ")
         firstNameMatch = firstLastNames(0).Trim()
 
